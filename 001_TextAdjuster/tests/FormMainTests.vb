@@ -104,6 +104,36 @@ Public Class FormMainTests
         Assert.Equal(New System.Drawing.Point(30, 40), form.Location)
     End Sub
 
+    ' Under Mono no file can be opened, so Readme shows its message box (Mono draws the text
+    ' itself) and the web site item stays silent.
+    <Fact>
+    Public Sub HelpReadmeAndWebsite()
+        Dim form As FormMain = ShowMain()
+        Dim shown As String = ""
+        Dim onIdle As EventHandler = Sub(s, e)
+                                         For Each dlg As Form In New ArrayList(Application.OpenForms)
+                                             If dlg IsNot form Then
+                                                 shown &= dlg.Text & "|"
+                                                 For Each ctl As Control In dlg.Controls
+                                                     shown &= ctl.Text & "|"
+                                                 Next
+                                                 dlg.Close()
+                                             End If
+                                         Next
+                                     End Sub
+        AddHandler Application.Idle, onIdle
+        Try
+            MenuItem(form, 1, 1).PerformClick()
+            Application.DoEvents()
+            Assert.Equal("", shown)
+            MenuItem(form, 1, 0).PerformClick()
+        Finally
+            RemoveHandler Application.Idle, onIdle
+        End Try
+        Assert.Equal("Confirmation|OK|", shown)
+        Assert.True(File.Exists(Path.Combine(Path.GetDirectoryName(New Uri(GetType(FormMain).Assembly.CodeBase).LocalPath), "Readme_En.txt")))
+    End Sub
+
     ' The dialog is modal, so it is read and closed from the Idle event of its own loop.
     <Fact>
     Public Sub HelpAboutShowsDialogOverMainWindow()
