@@ -75,8 +75,7 @@ Public Class FormMain
             ' the Catch.
             System.Diagnostics.Process.Start(Application.StartupPath & "\Readme_En.txt")
         Catch
-            Dim str As String = "Readme file is not found." & "    "
-            MessageBox.Show(str, "Confirmation", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Readme file is not found.    ", "Confirmation", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 

@@ -50,8 +50,7 @@ Public Class FormMain
             ' Any failure to start, not only a missing file, shows this message.
             System.Diagnostics.Process.Start(Application.StartupPath & "\Readme_En.txt")
         Catch
-            Dim s As String = "Readme file is not found.    "
-            MessageBox.Show(s, "Confirmation", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show("Readme file is not found.    ", "Confirmation", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
     End Sub
 
